@@ -1,7 +1,7 @@
 Module Options_User
     Function Load_Options() As Boolean
         Write2Log("טעינת פרופיל אישי")
-        Dim fileUpd As String = "UserProfile\Profile.Upi"
+        Dim fileUpd As String = System.IO.Path.Combine("UserProfile", "Profile.Upi")
         Dim xml2 As New System.Xml.XmlDocument
         If System.IO.File.Exists(fileUpd) = False Then
             Save_Options()
@@ -192,8 +192,8 @@ Module Options_User
         subNode1 = xml2.CreateElement("View_LearnAnimalColor") : sub1.AppendChild(subNode1) : subNode1.InnerText = View_LearnAnimalColor
 
         xml2.AppendChild(sub0)
-        If System.IO.File.Exists("UserProfile\") = False Then System.IO.Directory.CreateDirectory("UserProfile\")
-        Dim oTextWriter As New System.Xml.XmlTextWriter("UserProfile\" & fileUpd, System.Text.Encoding.UTF8)
+        If System.IO.File.Exists("UserProfile") = False Then System.IO.Directory.CreateDirectory("UserProfile")
+        Dim oTextWriter As New System.Xml.XmlTextWriter(System.IO.Path.Combine("UserProfile", fileUpd), System.Text.Encoding.UTF8)
         xml2.WriteTo(oTextWriter)
         oTextWriter.Close()
     End Function
