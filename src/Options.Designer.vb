@@ -168,6 +168,7 @@ Partial Class Options
         Me.TPassWord.Name = "TPassWord"
         Me.TPassWord.Size = New System.Drawing.Size(100, 20)
         Me.TPassWord.TabIndex = 5
+        Me.TPassWord.Visible = False
         '
         'LockSys
         '
