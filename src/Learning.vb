@@ -123,7 +123,7 @@ Public Class Learning
         If (Options_User.Guide_Voice) Then My.Computer.Audio.Stop()
     End Sub
 
-    Private Sub Btn_Calc_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Calc.MouseLeave
+    Private Sub Btn_Calc_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn_Calc.MouseLeave, Btn_Calc.Leave
         If (Options_User.Guide_Voice) Then My.Computer.Audio.Stop()
     End Sub
 
