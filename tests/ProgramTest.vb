@@ -26,6 +26,17 @@ Public MustInherit Class ProgramTest
         Return main
     End Function
 
+    ''' <summary>
+    ''' Opens a screen from the menu, as a child does.
+    ''' </summary>
+    Protected Shared Function Open(Of T As UserControl)(ByVal main As Global.Kids.iKid, ByVal menuButton As Button) As T
+        menuButton.PerformClick()
+        Assert.False(main.PanelMenu.Visible)
+        Dim screen = main.Controls.OfType(Of T)().Single()
+        Assert.Equal(DockStyle.Fill, screen.Dock)
+        Return screen
+    End Function
+
     Protected Shared Sub Raise(ByVal target As Control, ByVal handler As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
     End Sub

@@ -5,14 +5,6 @@
 Public Class ScreenTests
     Inherits ProgramTest
 
-    Private Function Open(Of T As UserControl)(ByVal main As Global.Kids.iKid, ByVal menuButton As Button) As T
-        menuButton.PerformClick()
-        Assert.False(main.PanelMenu.Visible)
-        Dim screen = main.Controls.OfType(Of T)().Single()
-        Assert.Equal(DockStyle.Fill, screen.Dock)
-        Return screen
-    End Function
-
     Private Shared Sub Back(ByVal main As Global.Kids.iKid, ByVal backButton As Button)
         backButton.PerformClick()
         Assert.True(main.PanelMenu.Visible)

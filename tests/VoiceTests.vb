@@ -7,16 +7,10 @@ Public Class VoiceTests
 
     Private ReadOnly player As WMPLib.WindowsMediaPlayer = GetType(Global.Kids.Audio).GetField("WMP", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
 
-    Private Function Open(Of T As UserControl)(ByVal menuButton As Func(Of Global.Kids.iKid, Button)) As T
-        Dim main = Start()
-        Global.Kids.My.MyProject.Computer.Audio.Stop()
-        menuButton(main).PerformClick()
-        Return main.Controls.OfType(Of T)().Single()
-    End Function
-
     <Fact>
     Public Sub Hover_plays_the_buttons_clip_and_leaving_stops_it()
-        Dim games = Open(Of Global.Kids.Games)(Function(main) main.BtnGames)
+        Dim main = Start()
+        Dim games = Open(Of Global.Kids.Games)(main, main.BtnGames)
 
         Raise(games.BTN_Cars, "OnMouseHover", EventArgs.Empty)
         Assert.EndsWith("Voice\Racing.mp3", player.URL)
@@ -29,7 +23,9 @@ Public Class VoiceTests
     <Fact>
     Public Sub Nothing_plays_while_the_guide_is_off()
         Global.Kids.Options_User.Guide_Voice = False
-        Dim games = Open(Of Global.Kids.Games)(Function(main) main.BtnGames)
+        Dim main = Start()
+        Global.Kids.My.MyProject.Computer.Audio.Stop()
+        Dim games = Open(Of Global.Kids.Games)(main, main.BtnGames)
 
         Raise(games.BTN_Puzzle, "OnMouseHover", EventArgs.Empty)
 
@@ -38,7 +34,8 @@ Public Class VoiceTests
 
     <Fact>
     Public Sub Learning_Calc_stops_its_clip_when_it_loses_focus()
-        Dim learning = Open(Of Global.Kids.Learning)(Function(main) main.BtnLearning)
+        Dim main = Start()
+        Dim learning = Open(Of Global.Kids.Learning)(main, main.BtnLearning)
 
         Raise(learning.Btn_Calc, "OnMouseHover", EventArgs.Empty)
         Assert.EndsWith("Voice\Calc_Advance.mp3", player.URL)
