@@ -78,8 +78,8 @@ Module Options_User
 
         winOptions.LearningList.ClearSelected()
         If View_AlefBet = True Then winOptions.LearningList.SetItemCheckState(0, CheckState.Checked)
-        If View_Calc = True Then winOptions.LearningList.SetItemCheckState(1, CheckState.Checked)
-        If View_SimpleCalc = True Then winOptions.LearningList.SetItemCheckState(2, CheckState.Checked)
+        If View_Calc = True Then winOptions.LearningList.SetItemCheckState(2, CheckState.Checked)
+        If View_SimpleCalc = True Then winOptions.LearningList.SetItemCheckState(1, CheckState.Checked)
         If View_ABC = True Then winOptions.LearningList.SetItemCheckState(3, CheckState.Checked)
         If View_LearnEnglish = True Then winOptions.LearningList.SetItemCheckState(4, CheckState.Checked)
         If View_LearnAnimalColor = True Then winOptions.LearningList.SetItemCheckState(5, CheckState.Checked)
@@ -113,8 +113,8 @@ Module Options_User
         View_Babies = winOptions.StoriesList.GetItemCheckState(6)
 
         View_AlefBet = winOptions.LearningList.GetItemCheckState(0)
-        View_SimpleCalc = winOptions.LearningList.GetItemCheckState(2)
-        View_Calc = winOptions.LearningList.GetItemCheckState(1)
+        View_SimpleCalc = winOptions.LearningList.GetItemCheckState(1)
+        View_Calc = winOptions.LearningList.GetItemCheckState(2)
         View_ABC = winOptions.LearningList.GetItemCheckState(3)
         View_LearnEnglish = winOptions.LearningList.GetItemCheckState(4)
         View_LearnAnimalColor = winOptions.LearningList.GetItemCheckState(5)

@@ -15,20 +15,29 @@ Public Class OptionsTests
     Public Sub Shows_the_saved_settings_and_saves_the_changed_ones()
         Global.Kids.Options_User.View_Bible = False
         Global.Kids.Options_User.ExitCodeWork = False
+        Global.Kids.Options_User.View_Calc = False
         Dim dlg = Open()
         Assert.False(dlg.StoriesList.GetItemChecked(2))
         Assert.True(dlg.StoriesList.GetItemChecked(1))
+        Assert.True(dlg.LearningList.GetItemChecked(1))
+        Assert.False(dlg.LearningList.GetItemChecked(2))
         Assert.False(dlg.ExitCodeW.Checked)
         Assert.False(dlg.TPassWord.Visible)
 
         dlg.Voice.Checked = False
         dlg.GamesList.SetItemChecked(3, False)
         dlg.StoriesList.SetItemChecked(2, True)
+        dlg.LearningList.SetItemChecked(1, False)
+        dlg.LearningList.SetItemChecked(2, True)
         dlg.ExitCodeW.Checked = True
         Assert.True(dlg.TPassWord.Visible)
         dlg.TPassWord.Text = "8642"
         dlg.BtnSave.PerformClick()
         Assert.True(dlg.IsDisposed)
+        Dim main = Global.Kids.My.MyProject.Forms.iKid
+        Dim screen = ProgramTest.Open(Of Global.Kids.Learning)(main, main.BtnLearning)
+        Assert.False(screen.Btn_CalcSimple.Visible)
+        Assert.True(screen.Btn_Calc.Visible)
 
         Global.Kids.Options_User.Guide_Voice = True
         Global.Kids.Options_User.View_Thinking = True
