@@ -35,20 +35,20 @@ Public Class Games
             BTN_Actions.Visible = True
         Else
             BTN_Actions.Visible = False
-            If myP = 5 Then myP = 6
+            If myP = 5 Then myP = 7
         End If
         If Options_User.View_Adventure Then
             BTN_Adventure.Visible = True
         Else
             BTN_Adventure.Visible = False
-            If myP = 6 Then myP = 7
+            If myP = 7 Then myP = 6
         End If
         If Options_User.View_Girls Then
             BTN_Girls.Visible = True
         Else
             BTN_Girls.Visible = False
             ' 888 means no category was shown, so the browser is left without a page.
-            If myP = 7 Then myP = 888
+            If myP = 6 Then myP = 888
         End If
         ' The Type numbers here must match the ones in the click handlers below.
         If myP <> 888 Then brWeb.Navigate(Options_User.WebSiteUrl & "GamesList.aspx?Type=" & myP)
