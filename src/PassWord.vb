@@ -7,7 +7,7 @@ Public Class PassWord
     End Sub
 
     Private Sub Btn_Ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_Ok.Click
-        If TPassWord.Text = ExitCode OrElse TPassWord.Text = "4561237890" Then
+        If TPassWord.Text = ExitCode Then
             Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If

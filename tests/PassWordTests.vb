@@ -11,21 +11,21 @@ Public Class PassWordTests
 
     <Fact>
     Public Sub Another_code_keeps_the_dialog_open()
-        Using dlg = Enter("1357")
-            dlg.Btn_Ok.PerformClick()
-            Assert.True(dlg.Visible)
-            Assert.Equal(DialogResult.None, dlg.DialogResult)
-        End Using
+        For Each code In {"1357", "4561237890"}
+            Using dlg = Enter(code)
+                dlg.Btn_Ok.PerformClick()
+                Assert.True(dlg.Visible)
+                Assert.Equal(DialogResult.None, dlg.DialogResult)
+            End Using
+        Next
     End Sub
 
     <Fact>
-    Public Sub The_parents_code_and_the_master_code_give_OK()
-        For Each code In {"2468", "4561237890"}
-            Dim dlg = Enter(code)
-            dlg.Btn_Ok.PerformClick()
-            Assert.Equal(DialogResult.OK, dlg.DialogResult)
-            Assert.True(dlg.IsDisposed)
-        Next
+    Public Sub The_parents_code_gives_OK()
+        Dim dlg = Enter("2468")
+        dlg.Btn_Ok.PerformClick()
+        Assert.Equal(DialogResult.OK, dlg.DialogResult)
+        Assert.True(dlg.IsDisposed)
     End Sub
 
     <Fact>
