@@ -152,8 +152,8 @@ Module Options_User
         Dim sub0, sub1 As System.Xml.XmlElement
         Dim subNode1 As System.Xml.XmlElement
         Dim fileUpd As String = "Profile.Upi"
-        If System.IO.File.Exists(fileUpd) Then
-            System.IO.File.Copy(fileUpd, fileUpd & ".old", True)
+        If System.IO.File.Exists(System.IO.Path.Combine("UserProfile", fileUpd)) Then
+            System.IO.File.Copy(System.IO.Path.Combine("UserProfile", fileUpd), System.IO.Path.Combine("UserProfile", fileUpd & ".old"), True)
         End If
         xml2.RemoveAll()
         xml2.AppendChild(xml2.CreateXmlDeclaration("1.0", "UTF-8", String.Empty))
