@@ -8,5 +8,6 @@ Module iPlay
     ''' </summary>
     Public Function PlayMp3(ByVal File As String) As Boolean
         My.Computer.Audio.Play(My.Application.Info.DirectoryPath & "\Voice\" & File & ".mp3", AudioPlayMode.Background)
+        Return True
     End Function
 End Module
