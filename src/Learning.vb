@@ -6,55 +6,55 @@ Public Class Learning
 
 
     ''' <summary>
-    ''' Shows only the enabled topic buttons and opens the first enabled topic. o holds that topic's
-    ''' Type number, matching the click handlers: 1 AlefBet, 2 CalcSimple, 3 Calc, 4 ABC, 5 English,
-    ''' 6 AnimalColor.
+    ''' Shows only the enabled topic buttons and opens the first enabled topic. whereTo holds that
+    ''' topic's Type number, matching the click handlers: 1 AlefBet, 2 CalcSimple, 3 Calc, 4 ABC,
+    ''' 5 English, 6 AnimalColor.
     ''' </summary>
-    Private Sub Stories_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim o As Integer
-        o = 1
+    Private Sub Learning_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim whereTo As Integer
+        whereTo = 1
         If Options_User.View_AlefBet = True Then
             Btn_AlefBet.Visible = True
         Else
             Btn_AlefBet.Visible = False
-            ' Each hidden topic advances o only if every earlier topic was hidden too, so these
-            ' checks must stay in Type order. For example, AlefBet and CalcSimple off with Calc on
-            ' gives o = 3, and later settings leave it at 3.
-            o = 2
+            ' Each hidden topic advances whereTo only if every earlier topic was hidden too, so
+            ' these checks must stay in Type order. For example, AlefBet and CalcSimple off with Calc
+            ' on gives whereTo = 3, and later settings leave it at 3.
+            whereTo = 2
         End If
         If Options_User.View_SimpleCalc = True Then
             Btn_CalcSimple.Visible = True
         Else
             Btn_CalcSimple.Visible = False
-            If o = 2 Then o = 3
+            If whereTo = 2 Then whereTo = 3
         End If
         If Options_User.View_Calc = True Then
             Btn_Calc.Visible = True
         Else
             Btn_Calc.Visible = False
-            If (o = 3) Then o = 4
+            If (whereTo = 3) Then whereTo = 4
         End If
         If Options_User.View_ABC = True Then
             Btn_ABC.Visible = True
         Else
             Btn_ABC.Visible = False
-            If (o = 4) Then o = 5
+            If (whereTo = 4) Then whereTo = 5
         End If
         If Options_User.View_LearnEnglish = True Then
             Btn_English.Visible = True
         Else
             Btn_English.Visible = False
-            If (o = 5) Then o = 6
+            If (whereTo = 5) Then whereTo = 6
         End If
         If Options_User.View_LearnAnimalColor = True Then
             Btn_AnimalColor.Visible = True
         Else
             Btn_AnimalColor.Visible = False
             ' 888 marks that no topic is enabled.
-            If (o = 6) Then o = 888
+            If (whereTo = 6) Then whereTo = 888
         End If
         ' With nothing enabled, the browser is left without a page.
-        If o <> 888 Then brWeb.Navigate(Options_User.WebSiteUrl & "LearningList.aspx?Type=" & o)
+        If whereTo <> 888 Then brWeb.Navigate(Options_User.WebSiteUrl & "LearningList.aspx?Type=" & whereTo)
     End Sub
 
     ''' <summary>
