@@ -89,11 +89,7 @@ Public Class Games
     Private Sub BTN_Actions_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_Actions.MouseHover
         If Options_User.Guide_Voice Then iPlay.PlayMp3("Action")
     End Sub
-    ''' <summary>
-    ''' Despite its name, this handler is wired to MouseHover like the others. The voice plays once
-    ''' the pointer rests on the button, not on entry.
-    ''' </summary>
-    Private Sub BTN_Back_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_Back.MouseHover
+    Private Sub BTN_Back_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_Back.MouseHover
         If Options_User.Guide_Voice Then iPlay.PlayMp3("Back")
     End Sub
     Private Sub BTN_Cars_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles BTN_Cars.MouseHover
