@@ -151,9 +151,9 @@ Module Options_User
         Dim xml2 As New System.Xml.XmlDocument
         Dim sub0, sub1 As System.Xml.XmlElement
         Dim subNode1 As System.Xml.XmlElement
-        Dim fileUpd As String = "Profile.Upi"
-        If System.IO.File.Exists(System.IO.Path.Combine("UserProfile", fileUpd)) Then
-            System.IO.File.Copy(System.IO.Path.Combine("UserProfile", fileUpd), System.IO.Path.Combine("UserProfile", fileUpd & ".old"), True)
+        Dim fileUpd As String = System.IO.Path.Combine("UserProfile", "Profile.Upi")
+        If System.IO.File.Exists(fileUpd) Then
+            System.IO.File.Copy(fileUpd, fileUpd & ".old", True)
         End If
         xml2.RemoveAll()
         xml2.AppendChild(xml2.CreateXmlDeclaration("1.0", "UTF-8", String.Empty))
@@ -193,7 +193,7 @@ Module Options_User
 
         xml2.AppendChild(sub0)
         If System.IO.File.Exists("UserProfile") = False Then System.IO.Directory.CreateDirectory("UserProfile")
-        Dim oTextWriter As New System.Xml.XmlTextWriter(System.IO.Path.Combine("UserProfile", fileUpd), System.Text.Encoding.UTF8)
+        Dim oTextWriter As New System.Xml.XmlTextWriter(fileUpd, System.Text.Encoding.UTF8)
         xml2.WriteTo(oTextWriter)
         oTextWriter.Close()
     End Function
